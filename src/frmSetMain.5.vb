@@ -12,21 +12,6 @@ Partial Public Class frmSetMain
 #End Region
 
 #Region " Var Set "
-    Const FixedTimeBody As String = "20xx-xx-xx" & vbCrLf & _
-                                     " Tue xx:xx" & vbCrLf & _
-                                     "----------" & vbCrLf & _
-                                     " SW1 :    " & vbCrLf & _
-                                     " SW2 :    " & vbCrLf & _
-                                     " SW3 :    " & vbCrLf & _
-                                     " SW4 :    " & vbCrLf & _
-                                     " SW5 :    " & vbCrLf & _
-                                     " SW6 :    " & vbCrLf & _
-                                     " SW7 :    " & vbCrLf & _
-                                     " SW8 :    " & vbCrLf & _
-                                     vbCrLf & _
-                                     " AN1 :    " & vbCrLf & _
-                                     " AN2 :    " & vbCrLf & _
-                                     " AN3 :    " & vbCrLf & vbCrLf
 #End Region
 
     Private Sub txtSMTPadrs_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSMTPadrs.KeyPress

@@ -1,23 +1,6 @@
 Partial Public Class frmSetMain
     Inherits System.Windows.Forms.Form
 
-    Private Const FixedTimeBody As String = "20xx-xx-xx" & vbCrLf & _
-        " Tue xx:xx" & vbCrLf & _
-        "----------" & vbCrLf & _
-        " SW1 :    " & vbCrLf & _
-        " SW2 :    " & vbCrLf & _
-        " SW3 :    " & vbCrLf & _
-        " SW4 :    " & vbCrLf & _
-        " SW5 :    " & vbCrLf & _
-        " SW6 :    " & vbCrLf & _
-        " SW7 :    " & vbCrLf & _
-        " SW8 :    " & vbCrLf & _
-        vbCrLf & _
-        " AN1 :    " & vbCrLf & _
-        " AN2 :    " & vbCrLf & _
-        " AN3 :    " & vbCrLf & _
-        vbCrLf
-
 #Region "Save File"
     Private Sub cmdSaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveFile.Click
         Dim delm(0) As Char
