@@ -528,7 +528,7 @@ Partial Public Class frmSetMain
 
                 For j = 0 To 11
                     For i = 0 To 4
-                        If cmbTOCC(j, i).SelectedIndex <> strData(kk) Then
+                        If Math.Max(cmbTOCC(j, i).SelectedIndex, 0) <> strData(kk) Then
                             TotalError += 1
                             cmbTOCC(j, i).BackColor = ErrorColor
                         End If

@@ -21,6 +21,14 @@ Public MustInherit Class FormTest
         Return Form
     End Function
 
+    ''' <summary>Clicks the button and answers the dialogs that it opens; returns their captions.</summary>
+    Protected Function Click(ByVal button As Button, ByVal ParamArray answers As String()) As List(Of String)
+        Using dialogs As New Dialogs(answers)
+            button.PerformClick()
+            Return dialogs.Captions
+        End Using
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If Form IsNot Nothing Then Form.Close()
         Environment.CurrentDirectory = startFolder

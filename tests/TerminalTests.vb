@@ -19,13 +19,6 @@ Public Class TerminalTests
         Form.btnTcpConnect.PerformClick()
     End Sub
 
-    Private Function Click(ByVal button As Button, ByVal ParamArray answers As String()) As List(Of String)
-        Using dialogs As New Dialogs(answers)
-            button.PerformClick()
-            Return dialogs.Captions
-        End Using
-    End Function
-
     <Fact>
     Public Sub ConnectShowsTheTerminal()
         OpenForm()
