@@ -79,13 +79,11 @@ Public Class Terminal
             Case "BLI"
                 value = Encoding.ASCII.GetBytes(CType(client.Client.LocalEndPoint, IPEndPoint).Address.ToString())
             Case Else
-                SyncLock store
-                    If command(1) = "S"c Then
-                        store(key) = request.Skip(head).ToArray()
-                    ElseIf command(1) = "L"c AndAlso store.ContainsKey(key) Then
-                        value = store(key)
-                    End If
-                End SyncLock
+                If command(1) = "S"c Then
+                    store(key) = request.Skip(head).ToArray()
+                ElseIf command(1) = "L"c AndAlso store.ContainsKey(key) Then
+                    value = store(key)
+                End If
         End Select
         Return Encoding.ASCII.GetBytes("OK").Concat(value).Concat({CByte(0)}).ToArray()
     End Function
