@@ -555,7 +555,7 @@ Partial Public Class frmSetMain
                 strData = line.Split(delm)
 
                 For i = 0 To 10
-                    If txtBody(i).Text <> strData(i) Then
+                    If txtBody(i).Text.Replace(vbCrLf, vbLf) <> strData(i).Replace(vbCrLf, vbLf) Then
                         TotalError += 1
                         txtBody(i).BackColor = ErrorColor
                     End If

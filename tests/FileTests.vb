@@ -99,4 +99,12 @@ Public Class FileTests
         look(Form)
         Assert.Equal({"txtSubject3"}, yellow)
     End Sub
+
+    <Fact>
+    Public Sub VerifyReadsABodyBrokenWithLfAloneAsEqual()
+        FillSettings("")
+        Form.txtBody9.Text = "1行目" & vbLf & "2行目"
+        Click(Form.cmdSaveFile, PathOf("a.dtm"), "OK")
+        Assert.Equal({"Open", "Verify OK"}, Click(Form.cmdVerify, PathOf("a.dtm"), "OK"))
+    End Sub
 End Class
