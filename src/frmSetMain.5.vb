@@ -73,8 +73,7 @@ Partial Public Class frmSetMain
 
         btstr = Encoding.Default.GetBytes(TBOX)
         If btstr.Length > MAX Then
-            btstr(MAX) = 0
-            TBOX = Encoding.Default.GetString(btstr)
+            TBOX = Encoding.Default.GetString(btstr, 0, MAX)
         End If
     End Sub
 
@@ -138,8 +137,11 @@ Partial Public Class frmSetMain
                 Call Wait(30)
                 TcpClientA = New TcpClient() '　クライアントとされるＴＣＰクライアントを作成
                 TcpClientA.ReceiveTimeout = 2000
-                TcpClientA.Connect(txtNBIOSname.Text, Integer.Parse(txtPortNum.Text)) '　Serverへ接続
-                MyStream = TcpClientA.GetStream()
+                Try
+                    TcpClientA.Connect(txtNBIOSname.Text, Integer.Parse(txtPortNum.Text)) '　Serverへ接続
+                    MyStream = TcpClientA.GetStream()
+                Catch                   '繋がらなければ次の再トライも失敗として数える
+                End Try
                 z = True
             End Try
             If Not z Then Exit Do
@@ -147,7 +149,12 @@ Partial Public Class frmSetMain
             txtErrMes.Text = ""
             Do_Events()
             rtC -= 1                    'エラー時の再トライ回数カウンター
-            If rtC = 0 Then Stop        '3回間違ったらStop
+            If rtC = 0 Then             '3回失敗したら通信を断ってエラーを知らせる
+                btnTcpCut_Click(btnTcpCut, EventArgs.Empty)
+                MessageBox.Show("端末と通信できません", "TCP Error")
+                Rcv = ""
+                Return Rcv
+            End If
         Loop
 
         RW_Count += 1                   'Progress Bar の加算
@@ -261,6 +268,7 @@ L0:
                 RDMOTO(i, jj) = ii                  'Save Data (Password etc.)
                 ii = GetItemNo(i, ii)
                 If ii = 99 Then ii = 0
+                If ii > cmbTOCC(i, jj).Items.Count - 1 Then ii = 0
                 cmbTOCC(i, jj).Text = cmbTOCC(i, jj).Items(ii)
             Next
 
@@ -528,6 +536,7 @@ L0:
         prgrsbRDWR.Visible = False
         prgrsbRDWR.Value = 0
         TabControl1.Refresh()
+        If OpenFlg = False Then Exit Sub        '通信が途切れた(SendGetRepが知らせた)
         MessageBox.Show("端末から全データを読み込んで表示しました", "Read data from Terminal")
         TcpOKflag = True
     End Sub
@@ -577,6 +586,7 @@ L0:
         prgrsbRDWR.Visible = False
         prgrsbRDWR.Value = 0
         Call Color_Clear()
+        If OpenFlg = False Then Exit Sub        '通信が途切れた(SendGetRepが知らせた)
         MessageBox.Show("全データを端末に書き込みました", "Written data to Terminal")
         TcpOKflag = True
     End Sub

@@ -148,6 +148,7 @@ Partial Public Class frmSetMain
 
         Dim InputFile As String
         Dim strData() As String
+        Dim sr As IO.StreamReader = Nothing
 
         Call Color_Clear()
 
@@ -155,7 +156,7 @@ Partial Public Class frmSetMain
             If dlg = DialogResult.OK Then
                 InputFile = OpenFileDialog1.FileName
 
-                Dim sr As IO.StreamReader = New IO.StreamReader(InputFile)
+                sr = New IO.StreamReader(InputFile)
                 Dim line, work As String
                 Dim CacuText As String
 
@@ -291,6 +292,8 @@ Partial Public Class frmSetMain
             End If
         Catch ex As Exception
             MessageBox.Show("ファイルが壊れているか、フォーマットが合いません。", "File Error")
+        Finally
+            If sr IsNot Nothing Then sr.Close()     'パスワードで中断した時もエラーの時も閉じる
         End Try
 
 
@@ -367,6 +370,7 @@ Partial Public Class frmSetMain
 
         Dim InputFile As String
         Dim strData() As String
+        Dim sr As IO.StreamReader = Nothing
 
         Call Color_Clear()
 
@@ -374,7 +378,7 @@ Partial Public Class frmSetMain
             If dlg = DialogResult.OK Then
                 InputFile = OpenFileDialog1.FileName
 
-                Dim sr As IO.StreamReader = New IO.StreamReader(InputFile)
+                sr = New IO.StreamReader(InputFile)
                 Dim line, work As String
                 Dim CacuText As String
 
@@ -576,6 +580,8 @@ Partial Public Class frmSetMain
             End If
         Catch ex As Exception
             MessageBox.Show("ファイルが壊れているか、フォーマットが合いません。", "File Error")
+        Finally
+            If sr IsNot Nothing Then sr.Close()     'パスワードで中断した時もエラーの時も閉じる
         End Try
     End Sub
 #End Region

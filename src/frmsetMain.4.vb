@@ -359,8 +359,12 @@ RETRY:
             Wait(30)
             TcpClientA = New System.Net.Sockets.TcpClient()
             TcpClientA.ReceiveTimeout = 2000
-            TcpClientA.Connect(txtNBIOSname.Text, Integer.Parse(txtPortNum.Text))
-            MyStream = TcpClientA.GetStream()
+            Try
+                TcpClientA.Connect(txtNBIOSname.Text, Integer.Parse(txtPortNum.Text))
+                MyStream = TcpClientA.GetStream()
+            Catch
+                ' Unreachable: the next attempt's write fails too and counts.
+            End Try
             flg = True
         End Try
 XX:
@@ -369,7 +373,10 @@ XX:
             Do_Events()
             i -= 1
             If i = 0 Then
-                Stop
+                ' Three failed attempts: say so and fall to the disconnected layout.
+                MessageBox.Show("端末と通信できません", "TCP Error")
+                flg = False
+                GoTo XX
             End If
             GoTo RETRY
         Else

@@ -13,11 +13,31 @@ Public Class TerminalTests
         serve.Start()
     End Sub
 
-    Private Sub Connect()
+    Private Sub Connect(Optional ByVal port As Integer = 0)
         Form.txtNBIOSname.Text = "localhost"
-        Form.txtPortNum.Text = CStr(terminal.Port)
+        Form.txtPortNum.Text = CStr(If(port = 0, terminal.Port, port))
         Form.btnTcpConnect.PerformClick()
     End Sub
+
+    ''' <summary>A terminal that answers the four requests of a connect, then resets the link and
+    ''' listens no more; returns its port.</summary>
+    Private Function DroppingTerminal() As Integer
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim serve As New Threading.Thread(
+            Sub()
+                Using client = listener.AcceptTcpClient()
+                    listener.Stop()
+                    For i = 1 To 4
+                        client.GetStream().Read(New Byte(255) {}, 0, 256)
+                        client.GetStream().Write({79, 75, 0}, 0, 3)
+                    Next
+                    client.LingerState = New Net.Sockets.LingerOption(True, 0)
+                End Using
+            End Sub) With {.IsBackground = True}
+        serve.Start()
+        Return CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+    End Function
 
     <Fact>
     Public Sub ConnectShowsTheTerminal()
@@ -89,6 +109,37 @@ Public Class TerminalTests
         Assert.Equal({"512", "25"}, {Form.txtLimit0.Text, Form.txtHyst0.Text})
         Assert.Equal({"630", "30"}, {Form.txtTmStart.Text, Form.txtTmInterval.Text})
         Assert.StartsWith("20xx-xx-xx", Form.txtBodyB.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ReadAllShowsARecipientWhoseAddressWasClearedAsNone()
+        OpenForm()
+        Connect()
+        Form.txtADRname0.Text = "A" : Form.txtADRadrs0.Text = "a@example.jp"
+        Form.txtADRname1.Text = "B" : Form.txtADRadrs1.Text = "b@example.jp"
+        Form.txtADRname2.Text = "C" : Form.txtADRadrs2.Text = "c@example.jp"
+        Form.TabControl1.SelectedTab = Form.TabPage3
+        Form.TabControl1.SelectedTab = Form.TabPage1
+        Form.cmbTOCC00.SelectedIndex = 3
+        Form.txtADRadrs2.Text = ""
+        Click(Form.btnWR_AllData, "OK", "OK", "OK")
+
+        Assert.Equal({"Read data from Terminal", "Read data from Terminal"}, Click(Form.btnRD_AllData, "OK", "OK"))
+        Assert.Equal("-------", Form.cmbTOCC00.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ALinkThatDropsIsReportedAndLeftOff()
+        OpenForm()
+        Connect(DroppingTerminal())
+        Assert.Equal({"Read data from Terminal", "TCP Error"}, Click(Form.btnRD_AllData, "OK", "OK"))
+        Assert.Equal("COMM OFF", Form.lblConnect.Text)
+        Assert.True(Form.btnTcpConnect.Enabled)
+
+        Connect(DroppingTerminal())
+        Form.Wait(100)
+        Assert.Equal({"TCP Error"}, Click(Form.btnReset, "OK"))
+        Assert.Equal("COMM OFF", Form.lblConnect.Text)
     End Sub
 
     <Fact>
