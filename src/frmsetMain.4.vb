@@ -363,7 +363,7 @@ RETRY:
                 TcpClientA.Connect(txtNBIOSname.Text, Integer.Parse(txtPortNum.Text))
                 MyStream = TcpClientA.GetStream()
             Catch
-                ' Unreachable: the next attempt's write fails too and counts.
+                ' The terminal cannot be reached: the next attempt's write fails as well and counts.
             End Try
             flg = True
         End Try
