@@ -418,7 +418,7 @@ Partial Class frmSetMain
         '
         Me.lblIPname.AutoSize = True
         Me.lblIPname.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblIPname.Location = New System.Drawing.Point(MAXLENMES, 115)
+        Me.lblIPname.Location = New System.Drawing.Point(200, 115)
         Me.lblIPname.Name = "lblIPname"
         Me.lblIPname.Size = New System.Drawing.Size(98, 13)
         Me.lblIPname.TabIndex = 252
@@ -561,7 +561,7 @@ Partial Class frmSetMain
         '
         Me.Label1.AutoSize = True
         Me.Label1.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label1.Location = New System.Drawing.Point(MAXLENMES, 73)
+        Me.Label1.Location = New System.Drawing.Point(200, 73)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(94, 13)
         Me.Label1.TabIndex = 239
@@ -713,7 +713,7 @@ Partial Class frmSetMain
         '
         Me.Label155.Location = New System.Drawing.Point(378, 59)
         Me.Label155.Name = "Label155"
-        Me.Label155.Size = New System.Drawing.Size(MAXLENMES, 133)
+        Me.Label155.Size = New System.Drawing.Size(200, 133)
         Me.Label155.TabIndex = 234
         Me.Label155.Text = resources.GetString("Label155.Text")
         '
@@ -844,7 +844,7 @@ Partial Class frmSetMain
         '
         Me.chkSSL.AutoSize = True
         Me.chkSSL.Enabled = False
-        Me.chkSSL.Location = New System.Drawing.Point(MAXCNT, 462)
+        Me.chkSSL.Location = New System.Drawing.Point(88, 462)
         Me.chkSSL.Name = "chkSSL"
         Me.chkSSL.Size = New System.Drawing.Size(44, 16)
         Me.chkSSL.TabIndex = 15
@@ -885,7 +885,7 @@ Partial Class frmSetMain
         Me.GroupBox1.Controls.Add(Me.txtIPadr0)
         Me.GroupBox1.Controls.Add(Me.rbtnDHCP1)
         Me.GroupBox1.Controls.Add(Me.rbtnDHCP0)
-        Me.GroupBox1.Location = New System.Drawing.Point(MAXCNT, 84)
+        Me.GroupBox1.Location = New System.Drawing.Point(88, 84)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(262, 79)
         Me.GroupBox1.TabIndex = 218

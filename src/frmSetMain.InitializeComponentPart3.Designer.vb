@@ -602,7 +602,7 @@ Partial Public Class frmSetMain
         'cmbTOCC51
         '
         cmbTOCC51.FormattingEnabled = True
-        cmbTOCC51.Location = New System.Drawing.Point(125, MAXLENMES)
+        cmbTOCC51.Location = New System.Drawing.Point(125, 200)
         cmbTOCC51.Name = "cmbTOCC51"
         cmbTOCC51.Size = New System.Drawing.Size(103, 20)
         cmbTOCC51.TabIndex = 11
@@ -642,7 +642,7 @@ Partial Public Class frmSetMain
         'cmbTOCC41
         '
         cmbTOCC41.FormattingEnabled = True
-        cmbTOCC41.Location = New System.Drawing.Point(125, MAXCNT)
+        cmbTOCC41.Location = New System.Drawing.Point(125, 88)
         cmbTOCC41.Name = "cmbTOCC41"
         cmbTOCC41.Size = New System.Drawing.Size(103, 20)
         cmbTOCC41.TabIndex = 3

@@ -158,7 +158,7 @@ Partial Public Class frmSetMain
         Loop
 
         RW_Count += 1                   'Progress Bar の加算
-        n = (RW_Count / 88) * 100
+        n = (RW_Count / MAXCNT) * 100
         If n > 100 Then n = 100
         prgrsbRDWR.Value = n
         Return Rcv
