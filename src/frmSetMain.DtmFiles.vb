@@ -157,7 +157,7 @@ Partial Public Class frmSetMain
                 InputFile = OpenFileDialog1.FileName
 
                 sr = New IO.StreamReader(InputFile)
-                Dim line, work As String
+                Dim line, EncrypText As String
                 Dim CacuText As String
 
                 Dim RawText As String
@@ -168,7 +168,7 @@ Partial Public Class frmSetMain
 
                 line = sr.ReadLine()
                 strData = line.Split(delm)
-                work = strData(12)
+                EncrypText = strData(12)
                 CacuText = strData(14)
 
                 RawText = ""
@@ -187,8 +187,8 @@ Partial Public Class frmSetMain
                 End If
                 txtSetPassWD.Text = RawText
                 RawText = ""
-                For i = 1 To Len(work)
-                    pChar = Mid(work, i, 1)
+                For i = 1 To Len(EncrypText)
+                    pChar = Mid(EncrypText, i, 1)
                     If pChar = "~" Then pChar = ","
                     RawText += Chr(Asc(pChar) + 10)
                 Next
@@ -301,56 +301,56 @@ Partial Public Class frmSetMain
 #End Region
     Private Sub Color_Clear()
         Dim i As Integer
-        Dim yColor As Color
-        yColor = Color.White
+        Dim ClearColor As Color
+        ClearColor = Color.White
 
-        txtNBIOSname.BackColor = yColor
-        rbtnDHCP(0).BackColor = yColor
-        txtIPadr(0).BackColor = yColor
-        txtIPadr(1).BackColor = yColor
-        txtIPadr(2).BackColor = yColor
-        txtIPadr(3).BackColor = yColor
+        txtNBIOSname.BackColor = ClearColor
+        rbtnDHCP(0).BackColor = ClearColor
+        txtIPadr(0).BackColor = ClearColor
+        txtIPadr(1).BackColor = ClearColor
+        txtIPadr(2).BackColor = ClearColor
+        txtIPadr(3).BackColor = ClearColor
 
-        cmbCertificate.BackColor = yColor
-        txtSMTPadrs.BackColor = yColor
-        txtSMTPport.BackColor = yColor
-        txtFrName.BackColor = yColor
-        txtPOP3adrs.BackColor = yColor
-        txtUSERname.BackColor = yColor
-        txtPOP3port.BackColor = yColor
-        chkSSL.BackColor = yColor
+        cmbCertificate.BackColor = ClearColor
+        txtSMTPadrs.BackColor = ClearColor
+        txtSMTPport.BackColor = ClearColor
+        txtFrName.BackColor = ClearColor
+        txtPOP3adrs.BackColor = ClearColor
+        txtUSERname.BackColor = ClearColor
+        txtPOP3port.BackColor = ClearColor
+        chkSSL.BackColor = ClearColor
 
-        txtPassWord.BackColor = yColor
-        txtSetPassWD.BackColor = yColor
+        txtPassWord.BackColor = ClearColor
+        txtSetPassWD.BackColor = ClearColor
 
         For i = 0 To 9
-            txtADRname(i).BackColor = yColor
-            txtADRadrs(i).BackColor = yColor
+            txtADRname(i).BackColor = ClearColor
+            txtADRadrs(i).BackColor = ClearColor
         Next i
         For i = 0 To 11
-            cmbTrig(i).BackColor = yColor
+            cmbTrig(i).BackColor = ClearColor
         Next i
         For i = 0 To 3
             If i < 3 Then
-                txtLimit(i).BackColor = yColor
-                txtHyst(i).BackColor = yColor
+                txtLimit(i).BackColor = ClearColor
+                txtHyst(i).BackColor = ClearColor
             Else
-                txtTmStart.BackColor = yColor
-                txtTmInterval.BackColor = yColor
+                txtTmStart.BackColor = ClearColor
+                txtTmInterval.BackColor = ClearColor
             End If
         Next i
         Dim j As Integer
         For i = 0 To 11
             For j = 0 To 4
-                cmbTOCC(i, j).BackColor = yColor
+                cmbTOCC(i, j).BackColor = ClearColor
             Next j
         Next i
 
         For i = 0 To 11
-            txtSubject(i).BackColor = yColor
+            txtSubject(i).BackColor = ClearColor
         Next i
         For i = 0 To 11
-            txtBody(i).BackColor = yColor
+            txtBody(i).BackColor = ClearColor
         Next i
 
     End Sub
@@ -379,7 +379,7 @@ Partial Public Class frmSetMain
                 InputFile = OpenFileDialog1.FileName
 
                 sr = New IO.StreamReader(InputFile)
-                Dim line, work As String
+                Dim line, EncrypText As String
                 Dim CacuText As String
 
                 Dim RawText As String
@@ -389,7 +389,7 @@ Partial Public Class frmSetMain
 
                 line = sr.ReadLine()
                 strData = line.Split(delm)
-                work = strData(12)
+                EncrypText = strData(12)
                 CacuText = strData(14)
 
                 RawText = ""
@@ -411,8 +411,8 @@ Partial Public Class frmSetMain
                     End If
                 End If
                 RawText = ""
-                For i = 1 To Len(work)
-                    pChar = Mid(work, i, 1)
+                For i = 1 To Len(EncrypText)
+                    pChar = Mid(EncrypText, i, 1)
                     If pChar = "~" Then pChar = ","
                     RawText += Chr(Asc(pChar) + 10)
                 Next

@@ -10,7 +10,7 @@ Partial Public Class frmSetMain
     ''' Groups the numbered controls into arrays so one index addresses one mail slot. Also attaches
     ''' shared handlers, fills the choice lists and restores the saved connection name.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSetMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim i, j As Integer
 
@@ -186,7 +186,7 @@ Partial Public Class frmSetMain
 
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmSetMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If OpenFlg Then
             MyStream.Close()
             TcpClientA.Close()
@@ -545,10 +545,10 @@ XX:
     ''' </summary>
     Private Sub rbtnDHCP_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim i As Integer
-        Dim chr As RadioButton
+        Dim rbtn As RadioButton
         Dim P As Integer
-        chr = CType(sender, RadioButton)
-        P = CInt(chr.Tag)
+        rbtn = CType(sender, RadioButton)
+        P = CInt(rbtn.Tag)
         For i = 0 To 3
             If P = 0 Then
                 txtIPadr(i).Enabled = False
@@ -560,10 +560,10 @@ XX:
 
     Private Sub txtADRname_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         Dim P As Integer
-        Dim chr As TextBox
+        Dim box As TextBox
         Dim ll As Integer
-        chr = CType(sender, TextBox)
-        P = CInt(chr.Tag)
+        box = CType(sender, TextBox)
+        P = CInt(box.Tag)
         ' Lengths are counted in bytes of the system default encoding, so on a Japanese system a
         ' double-byte character counts 2 toward the 46. The test uses the length before the new
         ' key is added.
@@ -583,9 +583,9 @@ XX:
 
     Private Sub txtBody_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         Dim j, P As Integer
-        Dim chr As TextBox
-        chr = CType(sender, TextBox)
-        P = CInt(chr.Tag)
+        Dim box As TextBox
+        box = CType(sender, TextBox)
+        P = CInt(box.Tag)
         j = System.Text.Encoding.Default.GetBytes(txtBody(P).Text).Length
         ' Slot 11 is the timed status mail, whose body the terminal writes itself, so every key
         ' there is refused, backspace included. Other bodies stop at MAXLENMES bytes in the system
@@ -597,10 +597,10 @@ XX:
 
     Private Sub txtSubject_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         Dim P As Integer
-        Dim chr As TextBox
+        Dim box As TextBox
         Dim ll As Integer
-        chr = CType(sender, TextBox)
-        P = CInt(chr.Tag)
+        box = CType(sender, TextBox)
+        P = CInt(box.Tag)
         ll = System.Text.Encoding.Default.GetBytes(txtSubject(P).Text).Length
         ' Same byte-count rule as the name, with a limit of 62 bytes.
         If ll >= 62 And (e.KeyChar <> vbBack) Then

@@ -95,7 +95,7 @@ Partial Public Class frmSetMain
     End Sub
 
     Private Function SendGetRep(ByVal cm() As Byte, ByVal KN As Boolean, ByVal tm As Integer) As String
-        Dim z As Boolean = False
+        Dim retry As Boolean = False
         Dim i, n As Integer
         Dim str, ans As String
         Dim rtC As Integer = 3
@@ -142,10 +142,10 @@ Partial Public Class frmSetMain
                     MyStream = TcpClientA.GetStream()
                 Catch                   '繋がらなければ次の再トライも失敗として数える
                 End Try
-                z = True
+                retry = True
             End Try
-            If Not z Then Exit Do
-            z = False
+            If Not retry Then Exit Do
+            retry = False
             txtErrMes.Text = ""
             Do_Events()
             rtC -= 1                    'エラー時の再トライ回数カウンター
@@ -321,15 +321,15 @@ L0:
             SendMessage = Encoding.Default.GetBytes("MSS" & Hex(i) & txtSubject(i).Text & vbNullChar)
             Rcv = SendGetRep(SendMessage, True, WW)             'ネットワークデータを送信する and 返答を確認
             'Set TOCC
-            Dim OKskMt As String
+            Dim MotoStr As String
             Dim XX As Integer
-            OKskMt = GetAtesakiStr(i)
-            SendMessage = Encoding.Default.GetBytes("MST" & Hex(i) & OKskMt & vbNullChar)
+            MotoStr = GetAtesakiStr(i)
+            SendMessage = Encoding.Default.GetBytes("MST" & Hex(i) & MotoStr & vbNullChar)
             Rcv = SendGetRep(SendMessage, True, WW)             'ネットワークデータを送信する and 返答を確認
             'Set Trigger
             XX = cmbTrig(i).SelectedIndex
-            OKskMt = XX
-            SendMessage = Encoding.Default.GetBytes("MSG" & Hex(i) & OKskMt & vbNullChar)
+            MotoStr = XX
+            SendMessage = Encoding.Default.GetBytes("MSG" & Hex(i) & MotoStr & vbNullChar)
             Rcv = SendGetRep(SendMessage, False, WW)             'ネットワーク送信と返答の確認
             If 8 <= i And i <= 10 Then
                 SendMessage = Encoding.Default.GetBytes("MSD" & Hex(i - 8) & txtLimit(i - 8).Text & vbNullChar)
