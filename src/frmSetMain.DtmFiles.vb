@@ -4,14 +4,11 @@ Partial Public Class frmSetMain
 #Region "Save File"
     Private Sub cmdSaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveFile.Click
         Dim delm(0) As Char
-        delm(0) = Chr(34)
-        Dim delm2(0) As Char
-        delm2(0) = Chr(9)
+        delm(0) = Chr(9)
 
         If rbtnDHCP(0).Checked Then
             If txtNetBIOSorg.Text.Trim <> txtNBIOSname.Text.Trim Then
-                Dim dlg As DialogResult
-                dlg = MessageBox.Show("Net BIOS Name が変更されています。端末が保持しているNet BIOS Nameと異なると、端末にはアクセスできなくなります。" & vbCrLf & _
+                MessageBox.Show("Net BIOS Name が変更されています。端末が保持しているNet BIOS Nameと異なると、端末にはアクセスできなくなります。" & vbCrLf & _
                                 "どうしても変更する場合は、一旦端末に書き込み、端末を再起動し更にこのソフトも一旦終了して再起動した後にもう１度実行してください。" _
                                 , "Write to File", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 txtNBIOSname.Text = txtNetBIOSorg.Text
@@ -48,7 +45,7 @@ Partial Public Class frmSetMain
 
             For i = 1 To Len(RawText)
                 work = Chr(Asc(Mid(RawText, i, 1)) - 10)
-                If work = delm2 Then
+                If work = delm Then
                     EncrypText += "~"
                 Else
                     EncrypText += work
@@ -59,45 +56,45 @@ Partial Public Class frmSetMain
 
             For i = 1 To Len(RawText)
                 work = Chr(Asc(Mid(RawText, i, 1)) - 10)
-                If work = delm2 Then
+                If work = delm Then
                     CacuText += "~"
                 Else
                     CacuText += work
                 End If
             Next
 
-            line = txtNetBIOSorg.Text & delm2 & rbtnDHCP(0).Checked & delm2 & _
-                            txtIPadr(0).Text & delm2 & txtIPadr(1).Text & delm2 & _
-                            txtIPadr(2).Text & delm2 & txtIPadr(3).Text & delm2 & _
-                            cmbCertificate.SelectedIndex & delm2 & txtSMTPadrs.Text & delm2 & _
-                            txtSMTPport.Text & delm2 & txtFrName.Text & delm2 & _
-                            txtPOP3adrs.Text & delm2 & txtUSERname.Text & delm2 & _
-                            EncrypText & delm2 & txtPOP3port.Text & delm2 & _
-                            CacuText & delm2 & chkSSL.Checked
+            line = txtNetBIOSorg.Text & delm & rbtnDHCP(0).Checked & delm & _
+                            txtIPadr(0).Text & delm & txtIPadr(1).Text & delm & _
+                            txtIPadr(2).Text & delm & txtIPadr(3).Text & delm & _
+                            cmbCertificate.SelectedIndex & delm & txtSMTPadrs.Text & delm & _
+                            txtSMTPport.Text & delm & txtFrName.Text & delm & _
+                            txtPOP3adrs.Text & delm & txtUSERname.Text & delm & _
+                            EncrypText & delm & txtPOP3port.Text & delm & _
+                            CacuText & delm & chkSSL.Checked
 
             sw.WriteLine(line)
             line = ""
             For i = 0 To 9
-                line += txtADRname(i).Text & delm2 & txtADRadrs(i).Text
-                If i < 9 Then line += delm2
+                line += txtADRname(i).Text & delm & txtADRadrs(i).Text
+                If i < 9 Then line += delm
             Next i
             sw.WriteLine(line)
             line = ""
             For i = 0 To 11
                 line &= cmbTrig(i).SelectedIndex
-                If i < 11 Then line += delm2
+                If i < 11 Then line += delm
             Next i
             sw.WriteLine(line)
 
             line = ""
             For i = 0 To 3
                 If i < 3 Then
-                    line += txtLimit(i).Text & delm2 & txtHyst(i).Text
+                    line += txtLimit(i).Text & delm & txtHyst(i).Text
 
                 Else
-                    line += txtTmStart.Text & delm2 & txtTmInterval.Text
+                    line += txtTmStart.Text & delm & txtTmInterval.Text
                 End If
-                If i < 3 Then line += delm2
+                If i < 3 Then line += delm
             Next i
             sw.WriteLine(line)
 
@@ -111,7 +108,7 @@ Partial Public Class frmSetMain
                     line &= RD
                     If i = 11 And j = 4 Then
                     Else
-                        line += delm2
+                        line += delm
                     End If
                 Next
             Next
@@ -119,13 +116,13 @@ Partial Public Class frmSetMain
             line = ""
             For i = 0 To 11
                 line += txtSubject(i).Text
-                If i < 11 Then line += delm2
+                If i < 11 Then line += delm
             Next i
             sw.WriteLine(line)
             line = ""
             For i = 0 To 11
                 line += txtBody(i).Text
-                If i < 11 Then line += delm2
+                If i < 11 Then line += delm
             Next i
             sw.WriteLine(line)
             sw.Close()

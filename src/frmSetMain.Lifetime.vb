@@ -1,8 +1,6 @@
 Partial Public Class frmSetMain
     Inherits System.Windows.Forms.Form
 
-    'Windows フォーム デザイナーで必要です。
-
     Private TcpClientA As New System.Net.Sockets.TcpClient
 
     ''' <summary>

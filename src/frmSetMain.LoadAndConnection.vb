@@ -14,15 +14,8 @@ Partial Public Class frmSetMain
 
         Dim i, j As Integer
 
-        ReDim txtADRname(10), txtADRadrs(10)
-        ReDim txtBody(12), txtSubject(12)
-        ReDim cmbTOCC(12, 5), lblTOCC(8, 5)
-        ReDim cmbTrig(12)
-        ReDim txtLimit(3), txtHyst(3), rbtnDHCP(2), txtIPadr(4)
-
-
-        ' The initializers set the real lengths, replacing the ReDim sizes above: 10 names and
-        ' addresses, 12 subjects and bodies, 12 x 5 recipients, 8 x 5 labels.
+        ' The initializers set the lengths: 10 names and addresses, 12 subjects and bodies,
+        ' 12 x 5 recipients, 8 x 5 labels.
         txtADRname = New TextBox() {txtADRname0, txtADRname1, txtADRname2, txtADRname3, _
                                     txtADRname4, txtADRname5, txtADRname6, txtADRname7, _
                                     txtADRname8, txtADRname9}

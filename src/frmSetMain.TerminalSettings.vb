@@ -3,17 +3,6 @@ Imports System.Net.Sockets
 Partial Public Class frmSetMain
     Inherits System.Windows.Forms.Form
 
-#Region " Variables "
-
-    'Socket Communication
-
-    'TCP/IP Communication Status
-
-#End Region
-
-#Region " Var Set "
-#End Region
-
     Private Sub txtSMTPadrs_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSMTPadrs.KeyPress
         If e.KeyChar < "!"c Or e.KeyChar > "~"c Then
             If e.KeyChar <> ControlChars.Back Then e.Handled = True
@@ -118,7 +107,7 @@ Partial Public Class frmSetMain
                 Else
                     returnData = Encoding.ASCII.GetString(RcvBuf)
                 End If
-                Rcv = returnData.ToString
+                Rcv = returnData
                 For i = 1 To Rcv.Length
                     str = Mid(Rcv, i, 1)
                     If Asc(str) = 0 Then Exit For
@@ -262,9 +251,8 @@ L0:
             'Reat TOCC
             SendMessage = Encoding.Default.GetBytes("MLT" & Hex(i) & vbNullChar)
             Rcv = SendGetRep(SendMessage, False, RW)             'ネットワークデータを送信する and 返答を確認
-            Dim RWstr As String = Rcv
             For jj As Integer = 0 To 4               'Change to Combobox item number and set data to Combobox
-                ii = Val("&H" + Mid(RWstr, 1 + jj, 1))
+                ii = Val("&H" + Mid(Rcv, 1 + jj, 1))
                 RDMOTO(i, jj) = ii                  'Save Data (Password etc.)
                 ii = GetItemNo(i, ii)
                 If ii = 99 Then ii = 0
@@ -322,13 +310,11 @@ L0:
             Rcv = SendGetRep(SendMessage, True, WW)             'ネットワークデータを送信する and 返答を確認
             'Set TOCC
             Dim MotoStr As String
-            Dim XX As Integer
             MotoStr = GetAtesakiStr(i)
             SendMessage = Encoding.Default.GetBytes("MST" & Hex(i) & MotoStr & vbNullChar)
             Rcv = SendGetRep(SendMessage, True, WW)             'ネットワークデータを送信する and 返答を確認
             'Set Trigger
-            XX = cmbTrig(i).SelectedIndex
-            MotoStr = XX
+            MotoStr = cmbTrig(i).SelectedIndex
             SendMessage = Encoding.Default.GetBytes("MSG" & Hex(i) & MotoStr & vbNullChar)
             Rcv = SendGetRep(SendMessage, False, WW)             'ネットワーク送信と返答の確認
             If 8 <= i And i <= 10 Then
@@ -446,7 +432,7 @@ L0:
         Dim i As Integer
         Dim MotoStr As String
 
-        i = Val(cmbCertificate.SelectedIndex)
+        i = cmbCertificate.SelectedIndex
         SendMessage = Encoding.Default.GetBytes("BSC" & Hex(i) & vbNullChar)
         Rcv = SendGetRep(SendMessage, False, WW)             'ネットワークデータを送信する and 返答を確認
 
